@@ -1,0 +1,3 @@
+Public Class armor
+
+End Class

@@ -1,0 +1,3 @@
+Public Class block
+
+End Class

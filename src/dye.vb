@@ -1,0 +1,3 @@
+Public Class dye
+
+End Class

@@ -1,0 +1,30 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class food
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ListBox1 = New System.Windows.Forms.ListBox
+        Me.SuspendLayout()
+        '
+        'ListBox1
+        '
+        Me.ListBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListBox1.HorizontalScrollbar = True
+        Me.ListBox1.Items.AddRange(New Object() {"Bowl: 3 Wooden Planks", "Mushroom Stew: Bowl + Red Mushroom + Brown Mushroom", "Bread: 3 Wheat", "Sugar: Sugar Cane", "Cake: 3 Milk Buckets + 2 Sugar + Egg + 3 Wheat"})
+        Me.ListBox1.Name = "ListBox1"
+        '
+        'food
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(240, 268)
+        Me.Controls.Add(Me.ListBox1)
+        Me.Name = "food"
+        Me.Text = "Food Recipes"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+End Class

@@ -1,0 +1,3 @@
+Public Class food
+
+End Class

@@ -1,0 +1,3 @@
+Public Class mechanism
+
+End Class

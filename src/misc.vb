@@ -1,0 +1,3 @@
+Public Class misc
+
+End Class

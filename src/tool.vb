@@ -1,0 +1,3 @@
+Public Class tool
+
+End Class

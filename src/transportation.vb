@@ -1,0 +1,3 @@
+Public Class transportation
+
+End Class

@@ -1,0 +1,3 @@
+Public Class weapon
+
+End Class

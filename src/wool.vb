@@ -1,0 +1,3 @@
+Public Class wool
+
+End Class
